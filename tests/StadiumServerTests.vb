@@ -1,0 +1,96 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program as its start does. Application.StartupPath is the test host's folder here, so
+''' the INI lies where the program looks from there.
+''' </summary>
+Public Class StadiumServerTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Ini As String = Application.StartupPath & "/Source/Pfad/Kitserver_Pfad.ini"
+
+    Private Shared Sub WriteIni(ByVal folder As String)
+        Directory.CreateDirectory(Path.GetDirectoryName(Ini))
+        File.WriteAllText(Ini, "[Pfad]" & vbLf & "1=" & folder & vbLf)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program through My.MyApplication and calls act with each open form from a timer
+    ''' on the program's thread until the program ends. After 10 s it closes every form itself,
+    ''' and the test fails.
+    ''' </summary>
+    Private Shared Sub RunProgram(ByVal act As Action(Of Form))
+        Dim ticks = 0
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   Dim forms = Application.OpenForms.Cast(Of Form)().ToList()
+                                   ticks += 1
+                                   If ticks <= 50 Then forms.ForEach(act) Else forms.Last().Close()
+                               End Sub
+            t.Start()
+            Call New Global.Stadium_Server.My.MyApplication().Run(New String() {})
+        End Using
+        Assert.True(ticks <= 50, "the program was still open after 10 s")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Directory.Exists(Application.StartupPath & "/Source") Then Directory.Delete(Application.StartupPath & "/Source", True)
+    End Sub
+
+    <Fact>
+    Public Sub StartsWithThePackAndKonamiStadiumSelectedAndNoDialogWhenTheIniExists()
+        WriteIni("/games")
+        Dim seen As New List(Of String)
+        RunProgram(Sub(f)
+                       Dim main = TryCast(f, StadiumServer)
+                       seen.Add(If(main Is Nothing, f.Name, main.ListBoxStadium.SelectedIndex & " " & main.ComboBoxDefaultStadium.Text))
+                       f.Close()
+                   End Sub)
+        Assert.Equal({"0 Konami Stadium"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutTheIniTheStartDialogSavesTheFolderThatLesenReadsBack()
+        Dispose()
+        Dim dialogs = 0
+        RunProgram(Sub(f)
+                       Dim dialog = TryCast(f, start)
+                       If dialog IsNot Nothing Then
+                           dialogs += 1
+                           dialog.TextBoxPfad.Text = "/games/pes"
+                           dialog.ButtonOK.PerformClick()
+                       ElseIf Application.OpenForms.Count = 1 Then
+                           f.Close()
+                       End If
+                   End Sub)
+        Dim folder As New StringBuilder(4096)
+        StadiumServer.Lesen("Pfad", "1", "", folder, folder.Capacity, Ini)
+        Assert.Equal(1, dialogs)
+        Assert.Equal("/games/pes", folder.ToString())
+    End Sub
+
+    <Fact>
+    Public Sub HelpAboutOpensTheAboutDialog()
+        WriteIni("/games")
+        Dim clicked = False, opened = False
+        RunProgram(Sub(f)
+                       If TypeOf f Is about Then
+                           opened = True
+                           CType(f, about).ButtonOK.PerformClick()
+                       ElseIf Not clicked Then
+                           clicked = True
+                           f.BeginInvoke(New MethodInvoker(AddressOf CType(f, StadiumServer).AboutToolStripMenuItem.PerformClick))
+                       ElseIf Application.OpenForms.Count = 1 Then
+                           f.Close()
+                       End If
+                   End Sub)
+        Assert.True(opened)
+    End Sub
+
+    <Fact>
+    Public Sub MenuCloseEndsTheProgram()
+        WriteIni("/games")
+        RunProgram(Sub(f) CType(f, StadiumServer).CloseToolStripMenuItem.PerformClick())
+        Assert.Empty(Application.OpenForms)
+    End Sub
+End Class
