@@ -63,7 +63,7 @@ Public Class StadiumServer
         Dim PathBuffer As StringBuilder = New StringBuilder(4096)
         ' Appended to Application.StartupPath, which has no trailing separator, so this part must
         ' begin with a slash. Windows accepts forward slashes in the resulting path.
-        Dim Filename As String = "/data/Pfad/Kitserver_Pfad.ini"
+        Dim Filename As String = "/Source/Pfad/Kitserver_Pfad.ini"
 
         ' GetPrivateProfileString copies the value of key "1" in section [Pfad] into PathBuffer.
         ' The call writes at most Capacity characters, including the terminating null, so a stored

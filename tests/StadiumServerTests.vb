@@ -34,7 +34,9 @@ Public Class StadiumServerTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Directory.Exists(Application.StartupPath & "/Source") Then Directory.Delete(Application.StartupPath & "/Source", True)
+        For Each folder In {"/Source", "/data"}
+            If Directory.Exists(Application.StartupPath & folder) Then Directory.Delete(Application.StartupPath & folder, True)
+        Next
     End Sub
 
     <Fact>
@@ -80,7 +82,7 @@ Public Class StadiumServerTests
                        ElseIf Not clicked Then
                            clicked = True
                            f.BeginInvoke(New MethodInvoker(AddressOf CType(f, StadiumServer).AboutToolStripMenuItem.PerformClick))
-                       ElseIf Application.OpenForms.Count = 1 Then
+                       ElseIf opened AndAlso Application.OpenForms.Count = 1 Then
                            f.Close()
                        End If
                    End Sub)
@@ -92,5 +94,39 @@ Public Class StadiumServerTests
         WriteIni("/games")
         RunProgram(Sub(f) CType(f, StadiumServer).CloseToolStripMenuItem.PerformClick())
         Assert.Empty(Application.OpenForms)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeStadiumCopiesThePackOverTheChosenStadiumsGameFiles()
+        Dim pack = Application.StartupPath & "/data/stadium/FIFA World Cup Stdium 2010/"
+        Dim game = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(pack)
+        Directory.CreateDirectory(game)
+        For n = 1 To 13
+            File.WriteAllText(pack & "unnamed_" & n & ".bin", "pack " & n)
+        Next
+        File.WriteAllText(game & "/unnamed_753.bin", "Konami Stadium")
+        ' The code reads the pack from "<exe folder>.\data\...": Windows drops that dot, Linux needs a link.
+        Process.Start("ln", "-sfn " & Application.StartupPath & " " & Application.StartupPath & ".").WaitForExit()
+        WriteIni(game)
+        Dim clicked = False, message As String = Nothing
+        RunProgram(Sub(f)
+                       Dim main = TryCast(f, StadiumServer)
+                       If main Is Nothing Then
+                           message = f.Text
+                           f.Close()
+                       ElseIf Not clicked Then
+                           clicked = True
+                           main.ComboBoxDefaultStadium.Text = "Stadio Olimpico"
+                           main.BeginInvoke(New MethodInvoker(AddressOf main.ButtonChangeStadium.PerformClick))
+                       ElseIf message IsNot Nothing AndAlso Application.OpenForms.Count = 1 Then
+                           main.Close()
+                       End If
+                   End Sub)
+        Dim targets = {817, 828, 839, 850, 861, 1664, 1665, 1666, 1667, 1668, 2022, 2109, 2132}
+        Assert.Equal("Done...", message)
+        Assert.Equal(targets.Select(Function(n, i) "pack " & (i + 1)), targets.Select(Function(n) File.ReadAllText(game & "/unnamed_" & n & ".bin")))
+        Assert.Equal("Konami Stadium", File.ReadAllText(game & "/unnamed_753.bin"))
+        Directory.Delete(game, True)
     End Sub
 End Class
