@@ -16,8 +16,8 @@ Public Class StadiumServerTests
 
     ''' <summary>
     ''' Starts the program through My.MyApplication and calls act with each open form from a timer
-    ''' on the program's thread until the program ends. After 10 s it closes every form itself,
-    ''' and the test fails.
+    ''' on the program's thread until the program ends. After 10 s it closes the forms itself, the
+    ''' newest first, and the test fails.
     ''' </summary>
     Private Shared Sub RunProgram(ByVal act As Action(Of Form))
         Dim ticks = 0
