@@ -68,13 +68,16 @@ Public Class StadiumServer
         ' GetPrivateProfileString copies the value of key "1" in section [Pfad] into PathBuffer.
         ' The call writes at most Capacity characters, including the terminating null, so a stored
         ' path of 4096 characters or more comes back cut short. If the file or the key is absent,
-        ' the default passed as the third argument is returned instead. The return value (the
-        ' number of characters copied) is not checked, so that case is not reported before the
-        ' copies below use the buffer.
+        ' the default passed as the third argument is returned instead. That empty folder is
+        ' reported below, and nothing is copied.
         Lesen("Pfad", "1", "", PathBuffer, PathBuffer.Capacity, Application.StartupPath & Filename)
         ' Shows the folder exactly as read, so the value the copies below will use can be checked
         ' on screen.
         textBoxPfadausIni.Text = PathBuffer.ToString
+        If PathBuffer.Length = 0 Then
+            MessageBox.Show("No game folder set ...", "Error...", MessageBoxButtons.OK)
+            Exit Sub
+        End If
 
         ' Konami Stadium
         If ListBoxStadium.SelectedIndex = 0 And ComboBoxDefaultStadium.SelectedIndex = 0 Then
@@ -99,10 +102,10 @@ Public Class StadiumServer
             My.Computer.FileSystem.CopyFile(Application.StartupPath & ".\data\stadium\FIFA World Cup Stdium 2010\unnamed_10.bin", PathBuffer.ToString & "\unnamed_1663.bin", True)
             My.Computer.FileSystem.CopyFile(Application.StartupPath & ".\data\stadium\FIFA World Cup Stdium 2010\unnamed_11.bin", PathBuffer.ToString & "\unnamed_2084.bin", True)
             ' In every block, the target for pack file 13 is the target for pack file 12 plus 23.
-            ' Here that is 2120 + 23 = 2143, and at index 2 it is 2106 + 23 = 2129. The pack file
+            ' Here that is 2108 + 23 = 2131, and at index 2 it is 2106 + 23 = 2129. The pack file
             ' 11 target has no fixed offset from these two; each block lists it on its own.
-            My.Computer.FileSystem.CopyFile(Application.StartupPath & ".\data\stadium\FIFA World Cup Stdium 2010\unnamed_12.bin", PathBuffer.ToString & "\unnamed_2120.bin", True)
-            My.Computer.FileSystem.CopyFile(Application.StartupPath & ".\data\stadium\FIFA World Cup Stdium 2010\unnamed_13.bin", PathBuffer.ToString & "\unnamed_2143.bin", True)
+            My.Computer.FileSystem.CopyFile(Application.StartupPath & ".\data\stadium\FIFA World Cup Stdium 2010\unnamed_12.bin", PathBuffer.ToString & "\unnamed_2108.bin", True)
+            My.Computer.FileSystem.CopyFile(Application.StartupPath & ".\data\stadium\FIFA World Cup Stdium 2010\unnamed_13.bin", PathBuffer.ToString & "\unnamed_2131.bin", True)
         End If
         ' Estadio Amazonas
         If ListBoxStadium.SelectedIndex = 0 And ComboBoxDefaultStadium.SelectedIndex = 1 Then
@@ -504,8 +507,9 @@ Public Class StadiumServer
             My.Computer.FileSystem.CopyFile(Application.StartupPath & ".\data\stadium\FIFA World Cup Stdium 2010\unnamed_13.bin", PathBuffer.ToString & "\unnamed_2132.bin", True)
         End If
 
-        ' Reached whenever no copy threw, including when no block matched, for example with
-        ' SelectedIndex at -1. The message therefore does not confirm that any file was written.
+        ' Reached whenever a folder was read and no copy threw, including when no block matched,
+        ' for example with SelectedIndex at -1. The message therefore does not confirm that any
+        ' file was written.
         MessageBox.Show("Stadium changed ...", "Done...", MessageBoxButtons.OK)
     End Sub
 

@@ -96,19 +96,19 @@ Public Class StadiumServerTests
         Assert.Empty(Application.OpenForms)
     End Sub
 
-    <Fact>
-    Public Sub ChangeStadiumCopiesThePackOverTheChosenStadiumsGameFiles()
+    ''' <summary>
+    ''' Puts the pack beside the program and folder into the INI, starts the program, picks stadium
+    ''' and clicks change Stadium. Returns the caption of the message box that answers.
+    ''' </summary>
+    Private Shared Function ChangeStadium(ByVal folder As String, ByVal stadium As String) As String
         Dim pack = Application.StartupPath & "/data/stadium/FIFA World Cup Stdium 2010/"
-        Dim game = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(pack)
-        Directory.CreateDirectory(game)
         For n = 1 To 13
             File.WriteAllText(pack & "unnamed_" & n & ".bin", "pack " & n)
         Next
-        File.WriteAllText(game & "/unnamed_753.bin", "Konami Stadium")
         ' The code reads the pack from "<exe folder>.\data\...": Windows drops that dot, Linux needs a link.
         Process.Start("ln", "-sfn " & Application.StartupPath & " " & Application.StartupPath & ".").WaitForExit()
-        WriteIni(game)
+        WriteIni(folder)
         Dim clicked = False, message As String = Nothing
         RunProgram(Sub(f)
                        Dim main = TryCast(f, StadiumServer)
@@ -117,16 +117,39 @@ Public Class StadiumServerTests
                            f.Close()
                        ElseIf Not clicked Then
                            clicked = True
-                           main.ComboBoxDefaultStadium.Text = "Stadio Olimpico"
+                           main.ComboBoxDefaultStadium.Text = stadium
                            main.BeginInvoke(New MethodInvoker(AddressOf main.ButtonChangeStadium.PerformClick))
                        ElseIf message IsNot Nothing AndAlso Application.OpenForms.Count = 1 Then
                            main.Close()
                        End If
                    End Sub)
+        Return message
+    End Function
+
+    <Fact>
+    Public Sub ChangeStadiumCopiesThePackOverTheChosenStadiumsGameFiles()
+        Dim game = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        File.WriteAllText(game & "/unnamed_753.bin", "Konami Stadium")
         Dim targets = {817, 828, 839, 850, 861, 1664, 1665, 1666, 1667, 1668, 2022, 2109, 2132}
-        Assert.Equal("Done...", message)
+        Assert.Equal("Done...", ChangeStadium(game, "Stadio Olimpico"))
         Assert.Equal(targets.Select(Function(n, i) "pack " & (i + 1)), targets.Select(Function(n) File.ReadAllText(game & "/unnamed_" & n & ".bin")))
         Assert.Equal("Konami Stadium", File.ReadAllText(game & "/unnamed_753.bin"))
         Directory.Delete(game, True)
+    End Sub
+
+    <Fact>
+    Public Sub KonamiStadiumTakesItsOwnFiles12And13AndLeavesGiuseppeMeazzasAlone()
+        Dim game = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        File.WriteAllText(game & "/unnamed_2120.bin", "Giuseppe Meazza")
+        File.WriteAllText(game & "/unnamed_2143.bin", "Giuseppe Meazza")
+        Assert.Equal("Done...", ChangeStadium(game, "Konami Stadium"))
+        Assert.Equal({"pack 12", "pack 13", "Giuseppe Meazza", "Giuseppe Meazza"}, {2108, 2131, 2120, 2143}.Select(Function(n) File.ReadAllText(game & "/unnamed_" & n & ".bin")))
+        Directory.Delete(game, True)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoFolderInTheIniChangeStadiumSaysSoAndCopiesNothing()
+        Assert.Equal("Error...", ChangeStadium("", "Konami Stadium"))
+        Assert.False(File.Exists("/unnamed_753.bin"))
     End Sub
 End Class
