@@ -29,7 +29,7 @@ Partial Class StadiumServer
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.Label7 = New System.Windows.Forms.Label
         Me.TextBoxKitserverPfad = New System.Windows.Forms.TextBox
-        Me.CheckBoxPfadKitververOK = New System.Windows.Forms.CheckBox
+        Me.CheckBoxKitserverPfadOK = New System.Windows.Forms.CheckBox
         Me.ButtonChangeStadium = New System.Windows.Forms.Button
         Me.textBoxPfadausIni = New System.Windows.Forms.TextBox
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
@@ -100,15 +100,15 @@ Partial Class StadiumServer
         Me.TextBoxKitserverPfad.Size = New System.Drawing.Size(60, 21)
         Me.TextBoxKitserverPfad.TabIndex = 246
         '
-        'CheckBoxPfadKitververOK
+        'CheckBoxKitserverPfadOK
         '
-        Me.CheckBoxPfadKitververOK.AutoSize = True
-        Me.CheckBoxPfadKitververOK.Location = New System.Drawing.Point(438, 64)
-        Me.CheckBoxPfadKitververOK.Name = "CheckBoxPfadKitververOK"
-        Me.CheckBoxPfadKitververOK.Size = New System.Drawing.Size(152, 17)
-        Me.CheckBoxPfadKitververOK.TabIndex = 247
-        Me.CheckBoxPfadKitververOK.Text = "CheckBoxKitserverPfadOK"
-        Me.CheckBoxPfadKitververOK.UseVisualStyleBackColor = True
+        Me.CheckBoxKitserverPfadOK.AutoSize = True
+        Me.CheckBoxKitserverPfadOK.Location = New System.Drawing.Point(438, 64)
+        Me.CheckBoxKitserverPfadOK.Name = "CheckBoxKitserverPfadOK"
+        Me.CheckBoxKitserverPfadOK.Size = New System.Drawing.Size(152, 17)
+        Me.CheckBoxKitserverPfadOK.TabIndex = 247
+        Me.CheckBoxKitserverPfadOK.Text = "CheckBoxKitserverPfadOK"
+        Me.CheckBoxKitserverPfadOK.UseVisualStyleBackColor = True
         '
         'ButtonChangeStadium
         '
@@ -202,7 +202,7 @@ Partial Class StadiumServer
         Me.ClientSize = New System.Drawing.Size(256, 403)
         Me.Controls.Add(Me.textBoxPfadausIni)
         Me.Controls.Add(Me.ButtonChangeStadium)
-        Me.Controls.Add(Me.CheckBoxPfadKitververOK)
+        Me.Controls.Add(Me.CheckBoxKitserverPfadOK)
         Me.Controls.Add(Me.TextBoxKitserverPfad)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.StatusStrip1)
@@ -231,7 +231,7 @@ Partial Class StadiumServer
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents TextBoxKitserverPfad As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBoxPfadKitververOK As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKitserverPfadOK As System.Windows.Forms.CheckBox
     Friend WithEvents ButtonChangeStadium As System.Windows.Forms.Button
     Friend WithEvents textBoxPfadausIni As System.Windows.Forms.TextBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
